@@ -151,7 +151,11 @@ L0:
     End Sub
 
     Private Sub playlist_open1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles playlist_open1.FileOk
-
+        ' Path and name go in at the same index, the name cut as Button4_Click cuts it.
+        For Each file In playlist_open1.FileNames
+            playlist_1.Items.Add(file)
+            songnamelist.Items.Add(file.Substring(file.LastIndexOf("\") + 1))
+        Next
     End Sub
 
     Private Sub sply_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles sply.FileOk
