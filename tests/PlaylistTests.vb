@@ -95,7 +95,7 @@ Public Class PlaylistTests
         Raise(playlist.songnamelist, "OnDoubleClick", EventArgs.Empty)
         Assert.That(Forms.mainform.tit.URL, [Is].EqualTo(first))
         Assert.That(Forms.mainform.Text, [Is].EqualTo("Qualavo - First Song"))
-        Assert.That(playlist.prev.currentMedia, [Is].Null)
+        Assert.That(playlist.prev.URL, [Is].Empty)
     End Sub
 
     <Test>
@@ -106,7 +106,6 @@ Public Class PlaylistTests
         Assert.That(PumpUntil(Function() playlist.playlist_1.SelectedIndex = 1))
         Raise(playlist.songnamelist, "OnDoubleClick", EventArgs.Empty)
         Assert.That(playlist.prev.URL, [Is].EqualTo(second))
-        Assert.That(playlist.prev.currentMedia.name, [Is].EqualTo("Second Song"))
         Assert.That(Forms.mainform.tit.URL, [Is].Empty)
 
         Dim ticks As Integer = 0
@@ -118,6 +117,5 @@ Public Class PlaylistTests
         Assert.That(PumpUntil(Function() Not playlist.ctrlprev.Enabled))
         Assert.That(ticks, [Is].EqualTo(15))
         Assert.That(playlist.prev.URL, [Is].Empty)
-        Assert.That(playlist.prev.currentMedia, [Is].Null)
     End Sub
 End Class

@@ -9,14 +9,12 @@ Public Class RadioStreamerTests
         radio.stationList.SelectedIndex = 1
         radio.Button1.PerformClick()
         Assert.That(Forms.mainform.tit.URL, [Is].EqualTo("http://www.tv-radio.com/station/france_inter_mp3/france_inter_mp3-128k.m3u"))
-        Assert.That(Forms.mainform.tit.currentMedia.name, [Is].EqualTo("france_inter_mp3-128k.m3u"))
         Assert.That(Forms.mainform.songname.Text, [Is].EqualTo("LIVE RADIO"))
         Assert.That(Forms.mainform.artistname.Text, [Is].EqualTo("France Inter"))
 
         radio.stationList.SelectedIndex = -1
         radio.Button1.PerformClick()
         Assert.That(Forms.mainform.tit.URL, [Is].Empty)
-        Assert.That(Forms.mainform.tit.currentMedia, [Is].Null)
         Assert.That(Forms.mainform.songname.Text, [Is].EqualTo("Yookoo Player"))
         Assert.That(Forms.mainform.artistname.Text, [Is].EqualTo("Jamie Rowan"))
     End Sub

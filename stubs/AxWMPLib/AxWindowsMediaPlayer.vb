@@ -27,8 +27,9 @@ Namespace AxWMPLib
                 Return _url
             End Get
             Set(ByVal value As String)
-                _url = If(value, "")
-                _media = If(_url = "", Nothing, Media.Open(_url))
+                value = If(value, "")
+                _media = If(value = "", Nothing, Media.Open(value))
+                _url = value
                 SetPlaying(_media IsNot Nothing)
             End Set
         End Property
