@@ -21,7 +21,6 @@ Namespace DevComponents.DotNetBar
         None = 0
         Left = 1
         Right = 2
-        Top = 4
         Bottom = 8
     End Enum
 

@@ -130,7 +130,6 @@ Namespace DevComponents.DotNetBar
             Using line As New Pen(Style.BorderColor.Color)
                 If Style.BorderSide.HasFlag(eBorderSide.Left) Then e.Graphics.DrawLine(line, 0, 0, 0, r.Bottom - 1)
                 If Style.BorderSide.HasFlag(eBorderSide.Right) Then e.Graphics.DrawLine(line, r.Right - 1, 0, r.Right - 1, r.Bottom - 1)
-                If Style.BorderSide.HasFlag(eBorderSide.Top) Then e.Graphics.DrawLine(line, 0, 0, r.Right - 1, 0)
                 If Style.BorderSide.HasFlag(eBorderSide.Bottom) Then e.Graphics.DrawLine(line, 0, r.Bottom - 1, r.Right - 1, r.Bottom - 1)
             End Using
         End Sub
