@@ -12,16 +12,16 @@ Public Class CurrentTrackInfo
             Dim fromString As String = browser.Document.GetElementById("mp3StoreShovelerShvlLink0").GetAttribute("href")
             fromString += """ class=""image-title""><img src="""
 
-            Dim wholeString As String = browser.DocumentText
-            Dim FirstIndex As Integer = (wholeString.IndexOf(fromString) + fromString.Length) - 1
-            Dim toString As String = """ width=""110"" height=""110"""
-            ' Matched against the whole page, so the first tag with these attributes anywhere in
-            ' the page ends the selection.
-            Dim SecondIndex As Integer = (wholeString.IndexOf(toString) - 1)
-
             ' The page text is loaded into the hidden RichTextBox so the cover address can be cut
-            ' out by selection.
-            RichTextBox1.Text = wholeString
+            ' out by selection. The offsets are found in the box's own text, since the box may
+            ' turn each line break into a single character.
+            RichTextBox1.Text = browser.DocumentText
+            Dim wholeString As String = RichTextBox1.Text
+            Dim FirstIndex As Integer = (wholeString.IndexOf(fromString) + fromString.Length)
+            Dim toString As String = """ width=""110"" height=""110"""
+            ' Matched from the start of the address, so the first tag with these attributes after
+            ' it ends the selection.
+            Dim SecondIndex As Integer = wholeString.IndexOf(toString, FirstIndex)
 
             RichTextBox1.SelectionStart = FirstIndex
             RichTextBox1.SelectionLength = (SecondIndex - FirstIndex)
@@ -50,7 +50,7 @@ Public Class CurrentTrackInfo
 
 
         Dim sQ As String = artistName.Text & " " & albumName.Text
-        browser.Navigate("http://www.amazon.com/s/ref=nb_sb_noss/182-9756610-5815830?url=search-alias%3Ddigital-music&field-keywords=" & sQ & "&x=0&y=0")
+        browser.Navigate("http://www.amazon.com/s/ref=nb_sb_noss/182-9756610-5815830?url=search-alias%3Ddigital-music&field-keywords=" & Uri.EscapeDataString(sQ) & "&x=0&y=0")
 
     End Sub
 

@@ -51,6 +51,10 @@ Public Class preferencesbox
             videoLocation.Text = My.Settings.videoLocation
         End If
 
+        chkMovie.Checked = My.Settings.srcVideo
+        chkMusic.Checked = My.Settings.srcMusic
+        chkImages.Checked = My.Settings.srcImages
+
         If My.Settings.KeepMiniOnTop = True Then
             chkMiniPlayerOnTop.Checked = True
         Else
@@ -149,8 +153,6 @@ Public Class preferencesbox
             My.Settings.autoUpdateFind = False
         End If
 
-        ' The source boxes are not filled from settings in Load, so they start unchecked each time
-        ' the window opens.
         If chkMovie.Checked = True Then
             My.Settings.srcVideo = True
         Else
@@ -205,6 +207,9 @@ Public Class preferencesbox
         Else
             My.Settings.TimeIncursions = False
         End If
+
+        My.Settings.VideoDefinition = comboVidDef.SelectedIndex
+        My.Settings.SubtitleLang = comboSubLang.SelectedIndex
 
         ' The labels are written back as shown, so the C:\ placeholder is what gets saved on first
         ' use.

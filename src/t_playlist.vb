@@ -65,8 +65,8 @@ Public Class t_playlist
             ofd.FileName = ""
             ofd.InitialDirectory = "C:\My Qualavo Playlists"
             ofd.ShowDialog()
-            ' If the dialog is cancelled, FileName stays empty, the writer throws, and the Catch
-            ' ends the save without writing anything.
+            ' If the dialog is cancelled, FileName stays empty, the writer throws, and the last
+            ' Catch ends the save without writing anything.
             Dim resolver As New IO.StreamWriter(ofd.FileName)
             For i = 0 To playlist_1.Items.Count - Val(1)
                 ' Each path is followed by ";", so reading the file back and splitting it leaves
@@ -74,6 +74,8 @@ Public Class t_playlist
                 resolver.Write(playlist_1.Items(i) & ";")
             Next
             resolver.Close()
+        Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            MsgBox("Error. The playlist could not be saved.", vbExclamation, "Qualavo")
         Catch ex As Exception
 
         End Try
@@ -186,8 +188,10 @@ L0:
                 Else
 
                     ' One tick per second with Maximum 15 stops the preview after about 15
-                    ' seconds, replacing the 2000 ms design-time interval.
+                    ' seconds, replacing the 2000 ms design-time interval. The count starts again
+                    ' for each preview.
                     ctrlprev.Interval = 1000
+                    ProgressBar1.Value = 0
                     ctrlprev.Start()
                     prev.URL = playlist_1.SelectedItem.ToString
                     prev.Ctlcontrols.play()

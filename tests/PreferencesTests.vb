@@ -15,6 +15,9 @@ Public Class PreferencesTests
         Settings.DisableVideos = True
         Settings.DisableExplicitLyrics = False
         Settings.TimeIncursions = True
+        Settings.srcVideo = True
+        Settings.srcMusic = False
+        Settings.srcImages = True
         Settings.Save()
     End Sub
 
@@ -29,6 +32,7 @@ Public Class PreferencesTests
         Assert.That({prefs.chkMiniPlayerOnTop.Checked, prefs.chkUpdateFinder.Checked, prefs.chkDisableRadio.Checked, prefs.chkDisableMusic.Checked,
                      prefs.chkDisableVideos.Checked, prefs.chkDisableExplicitLyrics.Checked, prefs.chkTimeLimit.Checked},
                     [Is].EqualTo({True, False, True, False, True, False, True}))
+        Assert.That({prefs.chkMovie.Checked, prefs.chkMusic.Checked, prefs.chkImages.Checked}, [Is].EqualTo({True, False, True}))
         prefs.Close()
 
         ' Only the music path is tested: when it is empty all three show C:\.
@@ -48,12 +52,15 @@ Public Class PreferencesTests
         prefs.chkDisableMusic.Checked = True
         prefs.chkDisableRadio.Checked = False
         prefs.chkMusic.Checked = True
+        prefs.comboVidDef.SelectedIndex = 1
+        prefs.comboSubLang.SelectedIndex = 3
         prefs.musicLocation.Text = "/chosen/music"
         prefs.Button3.PerformClick()
         Assert.That(prefs.IsDisposed, "Save & Close leaves the window open")
         Settings.Reload()
-        Assert.That({Settings.KeepMiniOnTop, Settings.autoUpdateFind, Settings.DisableMusic, Settings.DisableRadio, Settings.srcMusic, Settings.srcVideo, Settings.autoArtwork},
-                    [Is].EqualTo({False, True, True, False, True, False, True}))
+        Assert.That({Settings.KeepMiniOnTop, Settings.autoUpdateFind, Settings.DisableMusic, Settings.DisableRadio, Settings.srcMusic, Settings.srcVideo, Settings.srcImages, Settings.autoArtwork},
+                    [Is].EqualTo({False, True, True, False, True, True, True, True}))
+        Assert.That({Settings.VideoDefinition, Settings.SubtitleLang}, [Is].EqualTo({1, 3}))
         Assert.That(Settings.musicLocation, [Is].EqualTo("/chosen/music"))
         Assert.That(Settings.videoLocation, [Is].EqualTo("/stored/video"))
 
