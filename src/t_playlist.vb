@@ -60,20 +60,20 @@ Public Class t_playlist
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Try
-            Dim ofd As New SaveFileDialog
-            ofd.Filter = "Qualavo Playlist|*.qualavo"
-            ofd.FileName = ""
-            ofd.InitialDirectory = "C:\My Qualavo Playlists"
-            ofd.ShowDialog()
+            Dim savefilepls As New SaveFileDialog
+            savefilepls.Filter = "Qualavo Playlist|*.qualavo"
+            savefilepls.FileName = ""
+            savefilepls.InitialDirectory = "C:\My Qualavo Playlists"
+            savefilepls.ShowDialog()
             ' If the dialog is cancelled, FileName stays empty, the writer throws, and the last
             ' Catch ends the save without writing anything.
-            Dim resolver As New IO.StreamWriter(ofd.FileName)
-            For i = 0 To playlist_1.Items.Count - Val(1)
+            Dim writer As New IO.StreamWriter(savefilepls.FileName)
+            For i = 0 To playlist_1.Items.Count - 1
                 ' Each path is followed by ";", so reading the file back and splitting it leaves
                 ' one empty string at the end.
-                resolver.Write(playlist_1.Items(i) & ";")
+                writer.Write(playlist_1.Items(i) & ";")
             Next
-            resolver.Close()
+            writer.Close()
         Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
             MsgBox("Error. The playlist could not be saved.", vbExclamation, "Qualavo")
         Catch ex As Exception
@@ -89,34 +89,28 @@ Public Class t_playlist
         Try
 
 
-            Dim listfilename As String
-            Dim playlistread As List(Of String)
-            Dim playlistsuffix As Integer
-            Dim tempfilename As String
+            Dim listtext As String
             Dim openfilepls As New OpenFileDialog
             openfilepls.Filter = "Qualavo Playlist|*.qualavo"
             openfilepls.FileName = ""
             openfilepls.InitialDirectory = "C:\My Qualavo Playlists"
             openfilepls.ShowDialog()
-            Dim resolver = New IO.StreamReader(openfilepls.FileName)
-            listfilename = resolver.ReadToEnd()
-            resolver.Close()
-            Dim listfilenameparse As String()
-            listfilenameparse = listfilename.Split(";")
-            playlistsuffix = listfilenameparse.Count - Val(1)
-            For p = 0 To playlistsuffix
-                playlist_1.Items.Add(listfilenameparse(p))
+            Dim reader = New IO.StreamReader(openfilepls.FileName)
+            listtext = reader.ReadToEnd()
+            reader.Close()
+            Dim listentries As String()
+            listentries = listtext.Split(";")
+            For p = 0 To listentries.Count - 1
+                playlist_1.Items.Add(listentries(p))
             Next
             ' Remove drops only the first empty item, which is the one after the trailing ";".
             ' Items loaded earlier are kept, since nothing is cleared here.
             playlist_1.Items.Remove("")
-            playlistread = New List(Of String)(listfilenameparse)
-            For Each line In playlistread
-                tempfilename = line
-                If tempfilename <> "" Then
+            For Each line In listentries
+                If line <> "" Then
                     ' Only the file name is shown, e.g. "C:\Music\a.mp3" becomes "a.mp3", so both
                     ' lists stay aligned by index.
-                    songnamelist.Items.Add(tempfilename.Substring(tempfilename.LastIndexOf("\") + 1))
+                    songnamelist.Items.Add(line.Substring(line.LastIndexOf("\") + 1))
                 End If
 
             Next
@@ -166,7 +160,7 @@ L0:
 
     Private Sub ctrlprev_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctrlprev.Tick
 
-        ProgressBar1.Maximum = "15"
+        ProgressBar1.Maximum = 15
         ProgressBar1.Increment(1)
         If ProgressBar1.Value = ProgressBar1.Maximum Then
             prev.Ctlcontrols.stop()
@@ -174,7 +168,7 @@ L0:
             ctrlprev.Stop()
             ctrlprev.Enabled = False
             ' Resetting to 0 lets the next preview count from the start.
-            ProgressBar1.Value = "0"
+            ProgressBar1.Value = 0
         End If
 
     End Sub
@@ -184,7 +178,7 @@ L0:
         If My.Settings.PreviewOrPlay = True Then
             Try
 
-                If playlist_1.Items.Count = "0" Then
+                If playlist_1.Items.Count = 0 Then
                 Else
 
                     ' One tick per second with Maximum 15 stops the preview after about 15
