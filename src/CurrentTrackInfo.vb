@@ -17,14 +17,14 @@ Public Class CurrentTrackInfo
             ' turn each line break into a single character.
             RichTextBox1.Text = browser.DocumentText
             Dim wholeString As String = RichTextBox1.Text
-            Dim FirstIndex As Integer = (wholeString.IndexOf(fromString) + fromString.Length)
+            Dim FirstIndex As Integer = wholeString.IndexOf(fromString) + fromString.Length
             Dim toString As String = """ width=""110"" height=""110"""
             ' Matched from the start of the address, so the first tag with these attributes after
             ' it ends the selection.
             Dim SecondIndex As Integer = wholeString.IndexOf(toString, FirstIndex)
 
             RichTextBox1.SelectionStart = FirstIndex
-            RichTextBox1.SelectionLength = (SecondIndex - FirstIndex)
+            RichTextBox1.SelectionLength = SecondIndex - FirstIndex
 
             albumart.Load(RichTextBox1.SelectedText)
 
@@ -55,7 +55,7 @@ Public Class CurrentTrackInfo
     End Sub
 
 
-    Private Sub CircularProgress1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles progessWheel.ValueChanged
+    Private Sub progessWheel_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles progessWheel.ValueChanged
 
     End Sub
 

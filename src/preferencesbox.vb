@@ -222,7 +222,7 @@ Public Class preferencesbox
         Me.Close()
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles musicLocation.Click
+    Private Sub musicLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles musicLocation.Click
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
